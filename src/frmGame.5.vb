@@ -344,7 +344,7 @@ Partial Public Class frmGame
 
     End Sub
 
-    Private Sub btnPause_Click()
+    Private Sub btnPause_Click() Handles btnPause.Click
         My.Computer.Audio.Stop()
 
         ' A laser shot in flight is frozen by stopping its timer and remembered in
@@ -412,7 +412,7 @@ Partial Public Class frmGame
         btnTest.Focus()
     End Sub
 
-    Private Sub btnResume_Click()
+    Private Sub btnResume_Click() Handles btnResume.Click
         ' Tests whether or not the sound is muted before resuming the game.  If it isn't muted, the sound resumes its loop.
         If btnNew.Text = "Back" Then
             ' Resuming while the mode choice is open closes it and puts the New button back.

@@ -46,7 +46,7 @@ Partial Public Class frmGame
     ''' Starts a normal game. It also ends any game still running or paused and records its score
     ''' first.
     ''' </summary>
-    Public Sub btnNormal_Click()
+    Public Sub btnNormal_Click() Handles btnNormal.Click
         ' A game is running or paused only while Pause or Resume is visible. Challenge still holds
         ' the old mode here, so the score goes to that mode's list. This check must stay ahead of
         ' the line that overwrites Challenge.
@@ -187,7 +187,7 @@ Partial Public Class frmGame
     ''' Starts a hard game. It matches btnNormal_Click except for Challenge, the label shown, cubes
     ''' 5 and 6 being put into play, and the music.
     ''' </summary>
-    Public Sub btnHard_Click()
+    Public Sub btnHard_Click() Handles btnHard.Click
         ' The score is recorded under the old mode before Challenge is set to True below.
         If btnPause.Visible = True Or btnResume.Visible = True Then
             GameTermination = True

@@ -1,8 +1,6 @@
 Partial Public Class frmGame
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function SetCursorPos Lib "user32" (ByVal X As Integer, ByVal Y As Integer) As Integer
-
     ''' <summary>
     ''' Ends a round. btnPause.Visible doubles as the "round in progress" flag: this routine hides
     ''' it, and the other handlers test it before pausing.
