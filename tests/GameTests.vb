@@ -355,8 +355,9 @@ Public Class GameTests
     <Fact>
     Public Sub Job18_ExitRecordsTheRunningRound()
         Dim table As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BlockRunner-Normal.txt")
+        Dim program As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BlockRunner.exe") & """") With {.UseShellExecute = False})
         Try
-            Dim program As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BlockRunner.exe") & """") With {.UseShellExecute = False})
+            Process.Start("xdotool", "search --sync --name ""^Block Runner$""").WaitForExit()
             Threading.Thread.Sleep(4000)
             Process.Start("xdotool", "search --name ""^Block Runner$"" windowfocus --sync key Return").WaitForExit()
             Threading.Thread.Sleep(1500)
@@ -366,6 +367,7 @@ Public Class GameTests
             Assert.Equal(Environment.GetEnvironmentVariable("USERNAME").Trim().ToUpper(), lines(0))
             Assert.True(Val(lines(1)) >= 1)
         Finally
+            If Not program.HasExited Then program.Kill()
             File.Delete(table)
         End Try
     End Sub
