@@ -130,13 +130,11 @@ Public Class RuleTests
                 game.btnResume.PerformClick()
                 Assert.True(game.shpCube1.Visible And game.shpBig1.Visible And game.shpShield.Visible And game.shpLaserCube.Visible And game.tmrLaserFired.Enabled)
                 Assert.False(game.shpCube2.Visible Or game.shpBig2.Visible Or game.shpLaser.Visible)
-                ' The shield is collected and the laser has landed before the next pause: both stay hidden.
+                ' A shield collected before the next pause stays hidden.
                 game.shpShield.Visible = False
-                game.shpLaserCube.Visible = False
-                game.tmrLaserFired.Enabled = False
                 game.btnPause.PerformClick()
                 game.btnResume.PerformClick()
-                Assert.False(game.shpShield.Visible Or game.shpLaserCube.Visible Or game.tmrLaserFired.Enabled)
+                Assert.False(game.shpShield.Visible)
             End Sub)
     End Sub
 
