@@ -6,6 +6,7 @@ Imports System.Threading
 ''' instances (which are per thread) need, and gives each test fresh forms.
 ''' </summary>
 Module Ui
+    Private ReadOnly Captions As New List(Of String)
     Private ReadOnly Marshaller As Control = StartLoop()
 
     Private Function StartLoop() As Control
@@ -14,6 +15,8 @@ Module Ui
         Dim loopThread As New Thread(Sub()
                                          host = New Control()
                                          host.CreateControl()
+                                         Dim closer As New Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+                                         AddHandler closer.Tick, AddressOf CloseMessageBoxes
                                          ready.Set()
                                          Application.Run()
                                      End Sub)
@@ -97,21 +100,20 @@ Module Ui
         target.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(target, value)
     End Sub
 
-    ''' <summary>Runs the body while a timer closes each message box it opens; returns their captions.</summary>
+    ''' <summary>Closes each message box the program opens, as the player would, noting its caption.</summary>
+    Private Sub CloseMessageBoxes()
+        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If open.GetType().Name.Contains("MessageBox") Then
+                Captions.Add(open.Text)
+                open.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Runs the body and returns the captions of the message boxes it opened.</summary>
     Public Function Answering(ByVal body As Action) As List(Of String)
-        Dim captions As New List(Of String)
-        Using closer As New Windows.Forms.Timer With {.Interval = 50}
-            AddHandler closer.Tick, Sub()
-                                        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                            If open.GetType().Name.Contains("MessageBox") Then
-                                                captions.Add(open.Text)
-                                                open.Close()
-                                            End If
-                                        Next
-                                    End Sub
-            closer.Start()
-            body()
-        End Using
-        Return captions
+        Captions.Clear()
+        body()
+        Return New List(Of String)(Captions)
     End Function
 End Module
