@@ -471,6 +471,7 @@ Partial Public Class frmGame
         If VisibleLaserCube = True Then
             shpLaserCube.Visible = True
             tmrLaserFired.Enabled = True
+            VisibleLaserCube = False
         End If
 
         ' Each mode has its own looping track. Pausing stopped the audio, so it has to be started

@@ -130,11 +130,20 @@ Public Class RuleTests
                 game.btnResume.PerformClick()
                 Assert.True(game.shpCube1.Visible And game.shpBig1.Visible And game.shpShield.Visible And game.shpLaserCube.Visible And game.tmrLaserFired.Enabled)
                 Assert.False(game.shpCube2.Visible Or game.shpBig2.Visible Or game.shpLaser.Visible)
-                ' A shield collected before the next pause stays hidden.
+                ' The shot flies on and leaves the top, and the shield is collected. At the next resume
+                ' neither comes back, and a block in the shot's column stays where it was.
+                Do While game.tmrLaserFired.Enabled
+                    Fire(game, "tmrLaserFired_Tick")
+                Loop
                 game.shpShield.Visible = False
+                game.shpCube1.Location = New Point(game.shpLaserCube.Left, 300)
                 game.btnPause.PerformClick()
                 game.btnResume.PerformClick()
-                Assert.False(game.shpShield.Visible)
+                Assert.False(game.shpShield.Visible Or game.shpLaserCube.Visible)
+                Do While game.tmrLaserFired.Enabled
+                    Fire(game, "tmrLaserFired_Tick")
+                Loop
+                Assert.Equal(300, game.shpCube1.Top)
             End Sub)
     End Sub
 
