@@ -137,7 +137,8 @@ Public Class frmScores
         ' Errors are skipped, including lookups for labels that GetControlByName does not find.
         On Error Resume Next
 
-        ReadScores1()
+        ' A table that could not be read is not written over.
+        If Not ReadScores1() Then Exit Sub
         Dim LNumber As Object = 0, count As Object
         count = 0
         ' Stops at the player's own row or at slot 15. LNumber then holds the player's current
@@ -202,7 +203,8 @@ Public Class frmScores
     Public Sub CalculateHighScores2()
         On Error Resume Next
 
-        ReadScores2()
+        ' A table that could not be read is not written over.
+        If Not ReadScores2() Then Exit Sub
         Dim LNumber As Object = 0, count As Object
         count = 0
         Do
@@ -255,7 +257,7 @@ Public Class frmScores
         End If
     End Sub
 
-    Public Sub ReadScores1()
+    Public Function ReadScores1() As Boolean
 
         Dim position As Long
         position = 0
@@ -265,7 +267,7 @@ Public Class frmScores
             Dim sr As New StreamReader(Filename1)
             ' The file holds a name line followed by a score line for each rank, filled from row 1
             ' down.
-            Do While sr.Peek <> -1
+            Do While Err.Number = 0 AndAlso sr.Peek <> -1
                 position = position + 1
                 LabelName = GetControlByName(Me, "lblN" & position)
                 LabelName.Text = sr.ReadLine
@@ -274,10 +276,13 @@ Public Class frmScores
             Loop
             sr.Close()
         End If
+        ' False when the file is there but could not be read; the player is told.
+        ReadScores1 = (Err.Number = 0)
+        If Not ReadScores1 Then MsgBox("The high scores could not be read from " & Filename1, MsgBoxStyle.OkOnly, "High Scores")
         On Error GoTo 0
-    End Sub
+    End Function
 
-    Public Sub ReadScores2()
+    Public Function ReadScores2() As Boolean
 
         Dim position As Long
         position = 0
@@ -285,7 +290,7 @@ Public Class frmScores
         On Error Resume Next
         If File.Exists(Filename2) Then
             Dim sr As New StreamReader(Filename2)
-            Do While sr.Peek <> -1
+            Do While Err.Number = 0 AndAlso sr.Peek <> -1
                 position = position + 1
                 LabelName = GetControlByName(Me, "lblH" & position)
                 LabelName.Text = sr.ReadLine
@@ -294,15 +299,18 @@ Public Class frmScores
             Loop
             sr.Close()
         End If
+        ' False when the file is there but could not be read; the player is told.
+        ReadScores2 = (Err.Number = 0)
+        If Not ReadScores2 Then MsgBox("The high scores could not be read from " & Filename2, MsgBoxStyle.OkOnly, "High Scores")
         On Error GoTo 0
-    End Sub
+    End Function
 
     Private Sub WriteScores1()
         'writes the high scores
         If Filename1 = "" Then SetFileNames()
 
-        ' StreamWriter replaces the file and always writes 15 name and score line pairs. Any write
-        ' error is swallowed, leaving only the on-screen list updated.
+        ' StreamWriter replaces the file and always writes 15 name and score line pairs. A write
+        ' error is told to the player; the on-screen list keeps the new score.
         Try
             Dim sw As New StreamWriter(Filename1)
 
@@ -318,6 +326,7 @@ Public Class frmScores
 
             sw.Close()
         Catch ex As Exception
+            MsgBox("The high scores could not be saved to " & Filename1, MsgBoxStyle.OkOnly, "High Scores")
         End Try
 
     End Sub
@@ -341,6 +350,7 @@ Public Class frmScores
 
             sw.Close()
         Catch ex As Exception
+            MsgBox("The high scores could not be saved to " & Filename2, MsgBoxStyle.OkOnly, "High Scores")
         End Try
 
     End Sub

@@ -43,6 +43,11 @@ Public Class RuleTests
                                scores.Score = score
                                Return Answering(Sub() Fire(scores, calculate))
                            End Function
+                ' A table that cannot be read is not written over.
+                Using held As New FileStream(ScoreFile(mode), FileMode.Open, FileAccess.Read, FileShare.Write)
+                    Assert.Equal({"High Scores"}, play("NEW", 125))
+                End Using
+                Assert.Equal("P1", File.ReadLines(ScoreFile(mode)).First())
                 ' A better score takes its rank, shifts the rows below and the 15th drops off.
                 Assert.Equal({"New High Score"}, play("NEW", 125))
                 Assert.Equal({"P3=130", "NEW=125", "P4=120"}, table().Skip(2).Take(3))
