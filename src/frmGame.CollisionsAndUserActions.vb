@@ -332,13 +332,13 @@ Partial Public Class frmGame
             btnNormal.Visible = True
             btnHard.Visible = True
             btnNew.Text = "Back"
-            btnTest.Focus()
+            btnFocus.Focus()
         ElseIf btnNew.Text = "Back" Then
             btnNormal.Visible = False
             btnHard.Visible = False
             btnInstructions.Visible = True
             btnNew.Text = "New"
-            btnTest.Focus()
+            btnFocus.Focus()
         End If
 
 
@@ -409,7 +409,7 @@ Partial Public Class frmGame
         shpLaser2.BringToFront()
         shpSlow2.BringToFront()
 
-        btnTest.Focus()
+        btnFocus.Focus()
     End Sub
 
     Private Sub btnResume_Click() Handles btnResume.Click
@@ -486,7 +486,7 @@ Partial Public Class frmGame
             End If
         End If
 
-        btnTest.Focus()
+        btnFocus.Focus()
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click

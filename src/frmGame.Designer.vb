@@ -55,7 +55,7 @@ Partial Public Class frmGame
         Me.lblItemLaser = New System.Windows.Forms.Label()
         Me.btnMute = New System.Windows.Forms.Button()
         Me.lblPaused = New System.Windows.Forms.Label()
-        Me.btnTest = New System.Windows.Forms.Button()
+        Me.btnFocus = New System.Windows.Forms.Button()
         Me.tmrBlockSpeed = New System.Windows.Forms.Timer(Me.components)
         Me.lblMessage = New System.Windows.Forms.Label()
         Me.tmrSlowdown = New System.Windows.Forms.Timer(Me.components)
@@ -686,16 +686,16 @@ Partial Public Class frmGame
         Me.lblPaused.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.lblPaused.Visible = False
         '
-        'btnTest
+        'btnFocus
         '
-        Me.btnTest.BackColor = System.Drawing.Color.Black
-        Me.btnTest.Font = New System.Drawing.Font("Consolas", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnTest.Location = New System.Drawing.Point(550, 63)
-        Me.btnTest.Name = "btnTest"
-        Me.btnTest.Size = New System.Drawing.Size(66, 26)
-        Me.btnTest.TabIndex = 0
-        Me.btnTest.Text = "Focus"
-        Me.btnTest.UseVisualStyleBackColor = False
+        Me.btnFocus.BackColor = System.Drawing.Color.Black
+        Me.btnFocus.Font = New System.Drawing.Font("Consolas", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnFocus.Location = New System.Drawing.Point(550, 63)
+        Me.btnFocus.Name = "btnFocus"
+        Me.btnFocus.Size = New System.Drawing.Size(66, 26)
+        Me.btnFocus.TabIndex = 0
+        Me.btnFocus.Text = "Focus"
+        Me.btnFocus.UseVisualStyleBackColor = False
         '
         'tmrBlockSpeed
         '
@@ -921,7 +921,7 @@ Partial Public Class frmGame
         Me.Controls.Add(Me.btnResume)
         Me.Controls.Add(Me.btnPause)
         Me.Controls.Add(Me.btnNew)
-        Me.Controls.Add(Me.btnTest)
+        Me.Controls.Add(Me.btnFocus)
         Me.Controls.Add(Me.lblCover)
         Me.Controls.Add(Me.picShip)
         Me.Controls.Add(Me.ShapeContainer1)

@@ -66,7 +66,7 @@ Partial Public Class frmGame
             btnPause_Click()
         End If
         MsgBox("Block Runner was made by Alex Carter" & vbNewLine & "and Sam Rivers in the Spring of 2012.", , "About Block Runner")
-        btnTest.Focus()
+        btnFocus.Focus()
     End Sub
 
     Private Sub btnInstructions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInstructions.Click
@@ -74,7 +74,7 @@ Partial Public Class frmGame
             btnPause_Click()
         End If
         MsgBox("Welcome to Block Runner.  The goal of the game is to avoid being hit by the falling blocks by using the ARROW keys to move your ship left and right.  The circles are power-ups.  The blue circle is a ""shield"" power-up that allows you to take one hit.  The yellow circle is a ""laser"" power-up.  When you have it, press the UP arrow key or the SPACE bar to fire a laser once to destroy the blocks in its way.  The red circle is a ""slowdown"" power-up.  When you get it, the falling blocks immediately slow down, and then gradually start moving faster again.  The ""wraparound"" feature is always on.  Press ESC or ENTER to pause the game.  There are two game modes:  Normal and Hard.", , "Block Runner Instructions")
-        btnTest.Focus()
+        btnFocus.Focus()
     End Sub
 
     Private Sub frmGame_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove

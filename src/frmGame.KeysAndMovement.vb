@@ -43,7 +43,7 @@ Partial Public Class frmGame
                 MoveRight = True
                 MoveLeft = False
             End If
-            btnTest.Focus() 'Just to prevent the button focus appears if a player use the arrow keys for switching to other buttons
+            btnFocus.Focus() 'Just to prevent the button focus appears if a player use the arrow keys for switching to other buttons
             ' Returning True keeps the form from moving focus between buttons with the arrow
             ' keys.
             Return True
@@ -93,11 +93,11 @@ Partial Public Class frmGame
                     lblMessage.Visible = False
                 End If
             End If
-            btnTest.Focus() 'Just to prevent the button focus appears if a player use the arrow keys for switching to other buttons
+            btnFocus.Focus() 'Just to prevent the button focus appears if a player use the arrow keys for switching to other buttons
             Return True
         End If
         If keyData = Keys.Down Then
-            btnTest.Focus() 'Just to prevent the button focus appears if a player use the arrow keys for switching to other buttons
+            btnFocus.Focus() 'Just to prevent the button focus appears if a player use the arrow keys for switching to other buttons
             Return True
         End If
         Return MyBase.ProcessDialogKey(keyData)

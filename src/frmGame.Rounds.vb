@@ -4,7 +4,7 @@ Imports Microsoft.VisualBasic.PowerPacks
 Partial Public Class frmGame
     Inherits System.Windows.Forms.Form
 
-    Private Sub btnTest_Click(sender As System.Object, e As System.EventArgs) Handles btnTest.Click
+    Private Sub btnFocus_Click(sender As System.Object, e As System.EventArgs) Handles btnFocus.Click
 
     End Sub
 
@@ -178,9 +178,9 @@ Partial Public Class frmGame
         If MuteValue = False Then
             My.Computer.Audio.Play(My.Resources.MainMusic_32_S, AudioPlayMode.BackgroundLoop)
         End If
-        ' Focus moves to btnTest, whose Click handler is empty. A key that clicks the focused
+        ' Focus moves to btnFocus, whose Click handler is empty. A key that clicks the focused
         ' button then does nothing.
-        btnTest.Focus()
+        btnFocus.Focus()
     End Sub
 
     ''' <summary>
@@ -314,7 +314,7 @@ Partial Public Class frmGame
         If MuteValue = False Then
             My.Computer.Audio.Play(My.Resources.HardMusic_32_S, AudioPlayMode.BackgroundLoop)
         End If
-        btnTest.Focus()
+        btnFocus.Focus()
     End Sub
 
     ''' <summary>

@@ -248,12 +248,12 @@ Partial Public Class frmGame
             MuteValue = True
             btnMute.Text = "Unmute"
         End If
-        btnTest.Focus() 'Because pressing spacebar toggles mute, select button that doesn't do anything for the form to listen to spacebar 
+        btnFocus.Focus() 'Because pressing spacebar toggles mute, select button that doesn't do anything for the form to listen to spacebar 
     End Sub
 
     Private Sub btnScores_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnScores.Click
         If btnPause.Visible = True Then btnPause_Click()  'This pauses the game if the user presses Scores when playing
-        btnTest.Focus() 'Select button that doesn't do anything for the form to listen to spacebar
+        btnFocus.Focus() 'Select button that doesn't do anything for the form to listen to spacebar
         ' After the pause call above, this covers both a running and a paused game.
         If btnPause.Visible = True Or btnResume.Visible = True Then   'If the user pauses the game and views the scores, this changes the effect of the enter key
             frmScores.lblNewGame.Visible = False

@@ -75,7 +75,7 @@ Partial Public Class frmGame
     Friend WithEvents lblItemLaser As System.Windows.Forms.Label
     Friend WithEvents btnMute As System.Windows.Forms.Button
     Friend WithEvents lblPaused As System.Windows.Forms.Label
-    Friend WithEvents btnTest As System.Windows.Forms.Button
+    Friend WithEvents btnFocus As System.Windows.Forms.Button
     Friend WithEvents shpCube5 As Microsoft.VisualBasic.PowerPacks.RectangleShape
     Friend WithEvents shpCube1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
     Friend WithEvents shpCube2 As Microsoft.VisualBasic.PowerPacks.RectangleShape

@@ -88,7 +88,7 @@ Partial Class frmScores
         Me.lblHS11 = New System.Windows.Forms.Label()
         Me.lblHS12 = New System.Windows.Forms.Label()
         Me.btnBack = New System.Windows.Forms.Button()
-        Me.btnTest = New System.Windows.Forms.Button()
+        Me.btnFocus = New System.Windows.Forms.Button()
         Me.btnExit = New System.Windows.Forms.Button()
         Me.lblNewGame = New System.Windows.Forms.Label()
         Me.lbl13N = New System.Windows.Forms.Label()
@@ -911,17 +911,17 @@ Partial Class frmScores
         Me.btnBack.Text = "Back"
         Me.btnBack.UseVisualStyleBackColor = False
         '
-        'btnTest
+        'btnFocus
         '
-        Me.btnTest.BackColor = System.Drawing.Color.Black
-        Me.btnTest.Font = New System.Drawing.Font("Consolas", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnTest.ForeColor = System.Drawing.Color.Lime
-        Me.btnTest.Location = New System.Drawing.Point(-100, 33)
-        Me.btnTest.Name = "btnTest"
-        Me.btnTest.Size = New System.Drawing.Size(66, 26)
-        Me.btnTest.TabIndex = 1551
-        Me.btnTest.Text = "Focus"
-        Me.btnTest.UseVisualStyleBackColor = False
+        Me.btnFocus.BackColor = System.Drawing.Color.Black
+        Me.btnFocus.Font = New System.Drawing.Font("Consolas", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnFocus.ForeColor = System.Drawing.Color.Lime
+        Me.btnFocus.Location = New System.Drawing.Point(-100, 33)
+        Me.btnFocus.Name = "btnFocus"
+        Me.btnFocus.Size = New System.Drawing.Size(66, 26)
+        Me.btnFocus.TabIndex = 1551
+        Me.btnFocus.Text = "Focus"
+        Me.btnFocus.UseVisualStyleBackColor = False
         '
         'btnExit
         '
@@ -1345,7 +1345,7 @@ Partial Class frmScores
         Me.Controls.Add(Me.lbl13N)
         Me.Controls.Add(Me.lblNewGame)
         Me.Controls.Add(Me.btnExit)
-        Me.Controls.Add(Me.btnTest)
+        Me.Controls.Add(Me.btnFocus)
         Me.Controls.Add(Me.btnBack)
         Me.Controls.Add(Me.lblHS12)
         Me.Controls.Add(Me.lblHS11)
@@ -1488,7 +1488,7 @@ Partial Class frmScores
     Friend WithEvents lblHS11 As System.Windows.Forms.Label
     Friend WithEvents lblHS12 As System.Windows.Forms.Label
     Friend WithEvents btnBack As System.Windows.Forms.Button
-    Friend WithEvents btnTest As System.Windows.Forms.Button
+    Friend WithEvents btnFocus As System.Windows.Forms.Button
     Friend WithEvents btnExit As System.Windows.Forms.Button
     Friend WithEvents lblNewGame As System.Windows.Forms.Label
     Friend WithEvents lbl13N As System.Windows.Forms.Label

@@ -61,7 +61,7 @@ Public Class frmScores
 
     Private Sub btnBack_Click() Handles btnBack.Click
 
-        btnTest.Focus()
+        btnFocus.Focus()
 
         If lblNewGame.Visible Or StartNewGame = True Then
             frmGame.shpShield.Visible = False
@@ -400,10 +400,10 @@ Public Class frmScores
             ' Returning True consumes Enter, so no button on the form also receives it.
             Return True
         End If
-        ' Arrow keys are consumed and focus is parked on btnTest, which sits off the form at x
+        ' Arrow keys are consumed and focus is parked on btnFocus, which sits off the form at x
         ' -100.
         If (keyData = Keys.Down Or keyData = Keys.Up Or keyData = Keys.Right Or keyData = Keys.Left) Then
-            btnTest.Focus()
+            btnFocus.Focus()
             Return True
         End If
         Return MyBase.ProcessDialogKey(keyData)
@@ -428,7 +428,7 @@ Public Class frmScores
         End
     End Sub
 
-    Private Sub btnTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTest.Click
+    Private Sub btnFocus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFocus.Click
 
     End Sub
 
