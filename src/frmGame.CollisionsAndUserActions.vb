@@ -1,14 +1,6 @@
 Partial Public Class frmGame
     Inherits System.Windows.Forms.Form
 
-    'Private Variables
-
-
-    'Constants
-
-
-    'Public Variables
-
 #Region "Timed Events"
 
     ''' <summary>

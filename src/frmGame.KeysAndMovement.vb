@@ -63,7 +63,7 @@ Partial Public Class frmGame
                     picShip.Image = My.Resources.Ship_Blue
                 Else
                     If Time < START_OVERTIME Then
-                        'Blue Effect
+                        'Green Effect
                         picShip.Image = My.Resources.Ship_Green
                     End If
                     If Time >= START_OVERTIME And Time < START_HYPER_OVERTIME Then
@@ -80,7 +80,7 @@ Partial Public Class frmGame
                     End If
                 End If
                 ' NextTimeLaser is counted from the firing time, e.g. fired at Time 100 with
-                ' an INTERVAL_LASER of 50 gives 150.
+                ' an INTERVAL_LASER of 20 gives 120.
                 NextTimeLaser = Time + INTERVAL_LASER
                 LaserValue = False
                 shpLaserIcon.Visible = False
@@ -176,7 +176,7 @@ Partial Public Class frmGame
                     picShip.Image = My.Resources.Ship_Blue
                 Else
                     If Time < START_OVERTIME Then
-                        'Blue Effect
+                        'Green Effect
                         picShip.Image = My.Resources.Ship_Green
                     End If
                     If Time >= START_OVERTIME And Time < START_HYPER_OVERTIME Then

@@ -62,7 +62,7 @@ Partial Public Class frmGame
         DistanceH2 = DistanceH3 = DistanceH4 = DistanceH5 = DistanceH6 = DistanceH7 = DistanceH8 = DistanceH9 = DistanceH10 = 0
         lblHyper2.ForeColor = ColorHyperOvertime
         lblOvertime2.ForeColor = ColorHyperOvertime
-        '------------------------------ ask for user name 
+        '------------------------------ user name from the login name
         frmScores.GetUsername()
         '------------------------------ Random block config
         RandomizeBlockPositions()

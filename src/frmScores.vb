@@ -385,8 +385,8 @@ Public Class frmScores
 
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         If (keyData = Keys.Enter) Then
-            ' btnBack_Click sets lblNewGame visible, so when it was hidden both of these branches
-            ' run in turn.
+            ' btnBack_Click hides this window, after which lblNewGame.Visible reads False, so when it
+            ' was hidden only the first branch runs.
             If Not lblNewGame.Visible Then btnBack_Click()
             If lblNewGame.Visible Then
                 StartNewGame = True
